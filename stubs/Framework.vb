@@ -217,7 +217,6 @@ Namespace MicroFour.StrataFrame.UI.Windows.Forms.DevEx
       Properties = New RepositoryItem(AddressOf Populate)
     End Sub
 
-
     Private Sub Populate()
       If PopulationType = ListPopulationType.EnumPopulation Then
         Items.AddRange([Enum].GetValues(FindType(PopulationEnumName)).Cast(Of Object)().ToArray())
