@@ -20,9 +20,9 @@ Partial Class Form1
   <System.Diagnostics.DebuggerStepThrough()> _
   Private Sub InitializeComponent()
     Me.components = New System.ComponentModel.Container
-    Dim _Form1ListClass As New MicroFour.StrataFrame.UI.ListViewPopulationSettings
-    Dim _GroupCol1 As New MicroFour.StrataFrame.UI.ListViewPopulationColumn
-    Dim _GroupCol2 As New MicroFour.StrataFrame.UI.ListViewPopulationColumn
+    Dim _PopulationSettings As New MicroFour.StrataFrame.UI.ListViewPopulationSettings
+    Dim _NameColumn As New MicroFour.StrataFrame.UI.ListViewPopulationColumn
+    Dim _AddressColumn As New MicroFour.StrataFrame.UI.ListViewPopulationColumn
     Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
     Me.MaintenanceFormBarManager1 = New MicroFour.StrataFrame.UI.Windows.Forms.DevEx.MaintenanceFormBarManager(Me.components)
     Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl
@@ -254,18 +254,18 @@ Partial Class Form1
     Me.EnhancedList1.MainView = Me.GridView1
     Me.EnhancedList1.Name = "EnhancedList1"
     Me.EnhancedList1.ParentContainer = Me
-    _Form1ListClass.BusinessObjectType = "DevExpressSample.CustomersBO"
-    _Form1ListClass.DisplayFieldNames.AddRange(New String() {"cust_LastName", "cust_FirstName", "cust_Address1"})
-    _Form1ListClass.DropDownFormatString = ""
-    _GroupCol1.FormatString = "{0}, {1}"
-    _GroupCol1.PopulationType = MicroFour.StrataFrame.UI.ListViewColumnPopulationType.FormattedString
-    _GroupCol2.FormatString = "{2}"
-    _GroupCol2.PopulationType = MicroFour.StrataFrame.UI.ListViewColumnPopulationType.FormattedString
-    _Form1ListClass.FormatColumns.AddRange(New MicroFour.StrataFrame.UI.ListViewPopulationColumn() {_GroupCol1, _GroupCol2})
-    _Form1ListClass.FormatString = "{0}"
-    _Form1ListClass.MethodToExecute = "FillTop100;"
-    _Form1ListClass.ValueMember = "cust_pk"
-    Me.EnhancedList1.PopulationDataSourceSettings = _Form1ListClass
+    _PopulationSettings.BusinessObjectType = "DevExpressSample.CustomersBO"
+    _PopulationSettings.DisplayFieldNames.AddRange(New String() {"cust_LastName", "cust_FirstName", "cust_Address1"})
+    _PopulationSettings.DropDownFormatString = ""
+    _NameColumn.FormatString = "{0}, {1}"
+    _NameColumn.PopulationType = MicroFour.StrataFrame.UI.ListViewColumnPopulationType.FormattedString
+    _AddressColumn.FormatString = "{2}"
+    _AddressColumn.PopulationType = MicroFour.StrataFrame.UI.ListViewColumnPopulationType.FormattedString
+    _PopulationSettings.FormatColumns.AddRange(New MicroFour.StrataFrame.UI.ListViewPopulationColumn() {_NameColumn, _AddressColumn})
+    _PopulationSettings.FormatString = "{0}"
+    _PopulationSettings.MethodToExecute = "FillTop100;"
+    _PopulationSettings.ValueMember = "cust_pk"
+    Me.EnhancedList1.PopulationDataSourceSettings = _PopulationSettings
     Me.EnhancedList1.Size = New System.Drawing.Size(504, 155)
     Me.EnhancedList1.TabIndex = 0
     Me.EnhancedList1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})

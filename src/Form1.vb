@@ -3,12 +3,10 @@ Imports MicroFour.StrataFrame.Business
 Public Class Form1
 
   Private Sub EnhancedList1_RowPopulating(ByVal e As MicroFour.StrataFrame.UI.Windows.Forms.DevEx.EnhancedRowPopulatingEventArgs) Handles EnhancedList1.RowPopulating
-    Dim _Bo As CustomersBO = CType(e.BusinessObject, CustomersBO)
     e.ImageIndex = 0 'Use same Icon for every item
     e.UseGroup = True
     ' Rows with the same phone day type share one group header.
-    e.GroupHeaderText = _Bo.cust_PhoneDayType.ToString
-    _Bo = Nothing
+    e.GroupHeaderText = CType(e.BusinessObject, CustomersBO).cust_PhoneDayType.ToString
   End Sub
 
 
